@@ -205,9 +205,13 @@ Public Class Form1
         TBOutput.Text = ""
         Using Rng As RandomNumberGenerator = RandomNumberGenerator.Create()
             ' IsNumeric also accepts forms such as "2.5", which CInt rounds. A length of zero or
-            ' below leaves the output empty. A number beyond the Integer range makes CInt throw
-            ' OverflowException.
-            CharLength = CInt(TBNumLength.Text)
+            ' below leaves the output empty. A number beyond the Integer range is reported.
+            Try
+                CharLength = CInt(TBNumLength.Text)
+            Catch ex As OverflowException
+                MsgBox("[文字数(桁数)の指定]において,桁数が扱える範囲を超えています。", vbCritical, "エラー")
+                Exit Sub
+            End Try
             For Num = 1 To CharLength
                 Temp = SecureRandomIndex(Rng, LBChar.Items.Count)
                 TBOutput.Text &= LBChar.Items(Temp)
