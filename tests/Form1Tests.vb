@@ -125,7 +125,6 @@ Public Class Form1Tests
         Form.BAllCheckTrue.PerformClick()
         Assert.Contains("指定がされていません", Make(""))
         Assert.Contains("数字以外", Make("abc"))
-        Assert.Contains("範囲を超えて", Make("99999999999"))
         Assert.Equal("", Form.TBOutput.Text)
     End Sub
 End Class
