@@ -174,21 +174,21 @@ Public Class Form1
             For i = 1 To 10
                 ' i = 1 gives "0" and i = 10 gives "9". The letter loops below work the same way,
                 ' with i = 26 giving "z" or "Z".
-                LBChar.Items.Add(Chr(CInt(Asc("0")) + i - 1))
+                LBChar.Items.Add(Chr(Asc("0") + i - 1))
             Next
         End If
     End Sub
     Sub AddLBCharAlphaSmall()
         If CBSmall.Checked Then
             For i = 1 To 26
-                LBChar.Items.Add(Chr(CInt(Asc("a")) + i - 1))
+                LBChar.Items.Add(Chr(Asc("a") + i - 1))
             Next
         End If
     End Sub
     Sub AddLBCharAlphaBig()
         If CBBig.Checked Then
             For i = 1 To 26
-                LBChar.Items.Add(Chr(CInt(Asc("A")) + i - 1))
+                LBChar.Items.Add(Chr(Asc("A") + i - 1))
             Next
         End If
     End Sub
