@@ -199,7 +199,6 @@ Public Class Form1
     End Sub
 
     Sub GeneratePassword()
-        Dim Temp As Integer
         Dim CharLength As Integer
         ' Cleared first so that a failed conversion leaves no old password showing.
         TBOutput.Text = ""
@@ -213,8 +212,7 @@ Public Class Form1
                 Exit Sub
             End Try
             For Num = 1 To CharLength
-                Temp = SecureRandomIndex(Rng, LBChar.Items.Count)
-                TBOutput.Text &= LBChar.Items(Temp)
+                TBOutput.Text &= LBChar.Items(SecureRandomIndex(Rng, LBChar.Items.Count))
             Next
         End Using
     End Sub
